@@ -195,6 +195,10 @@ Partial Public Class Windows7
         Timer1.Enabled = False
     End Sub
 
+    Private Sub vmp3_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles vmp3.MouseLeave
+        Timer1.Enabled = False
+    End Sub
+
     Private Sub vmpeg_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles vmpeg.MouseLeave
         Timer1.Enabled = False
     End Sub

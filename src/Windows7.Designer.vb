@@ -59,7 +59,7 @@ Partial Class Windows7
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.RichTextBox2 = New System.Windows.Forms.RichTextBox
         Me.ietips = New System.Windows.Forms.LinkLabel
-        Me.bratatix = New System.Windows.Forms.LinkLabel
+        Me.beinpc = New System.Windows.Forms.LinkLabel
         Me.Label16 = New System.Windows.Forms.Label
         Me.Label17 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
@@ -713,7 +713,7 @@ Partial Class Windows7
         Me.Aboutpanel.Controls.Add(Me.Label2)
         Me.Aboutpanel.Controls.Add(Me.GroupBox1)
         Me.Aboutpanel.Controls.Add(Me.ietips)
-        Me.Aboutpanel.Controls.Add(Me.bratatix)
+        Me.Aboutpanel.Controls.Add(Me.beinpc)
         Me.Aboutpanel.Controls.Add(Me.Label16)
         Me.Aboutpanel.Controls.Add(Me.Label17)
         Me.Aboutpanel.Controls.Add(Me.GroupBox2)
@@ -800,17 +800,17 @@ Partial Class Windows7
         Me.ietips.TabStop = True
         Me.ietips.Text = "Contoso Tips"
         '
-        'bratatix
+        'beinpc
         '
-        Me.bratatix.AutoSize = True
-        Me.bratatix.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bratatix.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
-        Me.bratatix.Location = New System.Drawing.Point(90, 422)
-        Me.bratatix.Name = "bratatix"
-        Me.bratatix.Size = New System.Drawing.Size(104, 17)
-        Me.bratatix.TabIndex = 18
-        Me.bratatix.TabStop = True
-        Me.bratatix.Text = "Sam Example"
+        Me.beinpc.AutoSize = True
+        Me.beinpc.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.beinpc.LinkBehavior = System.Windows.Forms.LinkBehavior.HoverUnderline
+        Me.beinpc.Location = New System.Drawing.Point(90, 422)
+        Me.beinpc.Name = "beinpc"
+        Me.beinpc.Size = New System.Drawing.Size(104, 17)
+        Me.beinpc.TabIndex = 18
+        Me.beinpc.TabStop = True
+        Me.beinpc.Text = "Sam Example"
         '
         'Label16
         '
