@@ -1,0 +1,9 @@
+Imports System.Reflection
+
+Module Events
+
+    ''' <summary>Raises an event the way the control does, through its protected On... method.</summary>
+    Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+End Module
