@@ -5,8 +5,6 @@ Module RegEdit
 
     Sub Main(ByVal args() As String)
         Dim path As String = args(args.Length - 1)
-        ' "\name.reg" names the root of the current drive; Mono hands it on unquoted as "name.reg".
-        If Not File.Exists(path) Then path = IO.Path.Combine(IO.Path.GetPathRoot(Environment.CurrentDirectory), path.TrimStart("\"c))
         Dim key As RegistryKey = Nothing
         For Each line As String In File.ReadAllLines(path)
             line = line.Trim()

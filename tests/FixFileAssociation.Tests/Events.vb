@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' The tests share one process's forms, message loop and environment: one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Module Events
 
     ''' <summary>Raises an event the way the control does, through its protected On... method.</summary>

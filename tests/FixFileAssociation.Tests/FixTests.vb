@@ -4,6 +4,13 @@ Public Class FixTests
 
     Private Const FileExts As String = "Software\Microsoft\Windows\CurrentVersion\Explorer\FileExts\"
 
+    ''' <summary>The temp folder that the form reads from TEMP, with a space in its path as under a user name with one.</summary>
+    Private Shared ReadOnly Temp As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "File Fixes")).FullName
+
+    Shared Sub New()
+        Environment.SetEnvironmentVariable("TEMP", Temp)
+    End Sub
+
     ''' <summary>Clicks the icon and closes the "File Fixed" box from a timer that runs inside its loop.</summary>
     Private Shared Function ClickAndCloseTheBox(ByVal form As Windows7, ByVal icon As Control) As String
         Dim caption As String = Nothing
@@ -46,7 +53,7 @@ Public Class FixTests
         Using form As New Windows7()
             Assert.Equal("Fix File Association", ClickAndCloseTheBox(form, form.Controls.Find(icon, True).Single()))
         End Using
-        Assert.Equal(CType(Fix_File_Association.My.Resources.ResourceManager.GetObject(resource), Byte()), IO.File.ReadAllBytes("\" & file))
+        Assert.Equal(CType(Fix_File_Association.My.Resources.ResourceManager.GetObject(resource), Byte()), IO.File.ReadAllBytes(IO.Path.Combine(Temp, file)))
         Dim waited As Integer = 0
         Do While (HasUserChoice(extension) OrElse ProgId(extension) <> fixedProgId) AndAlso waited < 20000
             Threading.Thread.Sleep(200) : waited += 200
@@ -61,6 +68,6 @@ Public Class FixTests
             ClickAndCloseTheBox(form, form.vgif)
             ClickAndCloseTheBox(form, form.vgif)
         End Using
-        Assert.Equal(Fix_File_Association.My.Resources.giffix_vista, IO.File.ReadAllBytes("\vFixGIF.reg"))
+        Assert.Equal(Fix_File_Association.My.Resources.giffix_vista, IO.File.ReadAllBytes(IO.Path.Combine(Temp, "vFixGIF.reg")))
     End Sub
 End Class
