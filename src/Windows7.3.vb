@@ -67,7 +67,7 @@ Partial Public Class Windows7
 
     Private Sub vmp3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vmp3.Click
         My.Computer.FileSystem.WriteAllBytes(str + "\vFixMP3.reg", My.Resources.mp3fix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s " & str + "\vFixMP3.reg")
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixMP3.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
