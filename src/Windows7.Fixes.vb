@@ -13,127 +13,127 @@ Partial Public Class Windows7
     Private Sub vexe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vexe.Click
         ' False means overwrite, so clicking the same button twice leaves a single copy of the fix
         ' rather than one file holding the keys twice.
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixEXE.reg", My.Resources.exefix_vista, False)
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixEXE.reg", My.Resources.exefix_vista, False)
         ' The /s switch makes RegEdit import the file without its confirmation prompt.
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixEXE.reg""")
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixEXE.reg""")
         ' Process.Start returns as soon as RegEdit is launched, so this message appears without
         ' waiting for the import and without knowing whether it succeeded.
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vfol_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vfol.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixFOL.reg", My.Resources.folderfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixFOL.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixFOL.reg", My.Resources.folderfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixFOL.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vgif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vgif.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixGIF.reg", My.Resources.giffix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixGIF.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixGIF.reg", My.Resources.giffix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixGIF.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vico_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vico.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixICO.reg", My.Resources.icofix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixICO.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixICO.reg", My.Resources.icofix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixICO.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vinf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vinf.Click
         ' This Vista fix writes FixINF.reg, the same file name the Windows 7 INF fix uses, so each
         ' click overwrites whichever of the two was written last.
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixINF.reg", My.Resources.inffix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixINF.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixINF.reg", My.Resources.inffix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixINF.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vjpeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vjpeg.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixJPEG.reg", My.Resources.jpegfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixJPEG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixJPEG.reg", My.Resources.jpegfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixJPEG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vjs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vjs.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixJS.reg", My.Resources.jsfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixJS.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixJS.reg", My.Resources.jsfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixJS.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vlnk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vlnk.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixLNK.reg", My.Resources.lnkfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixLNK.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixLNK.reg", My.Resources.lnkfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixLNK.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vmp3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vmp3.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixMP3.reg", My.Resources.mp3fix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixMP3.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixMP3.reg", My.Resources.mp3fix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixMP3.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vmpeg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vmpeg.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixMPEG.reg", My.Resources.mpegfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixMPEG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixMPEG.reg", My.Resources.mpegfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixMPEG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vmsc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vmsc.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixMSC.reg", My.Resources.mscfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixMSC.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixMSC.reg", My.Resources.mscfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixMSC.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vreg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vreg.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixREG.reg", My.Resources.regfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixREG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixREG.reg", My.Resources.regfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixREG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vxml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vxml.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixSCR.reg", My.Resources.scrfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixSCR.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixSCR.reg", My.Resources.scrfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixSCR.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vtif_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vtif.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixtif.reg", My.Resources.tifffix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixtif.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixtif.reg", My.Resources.tifffix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixtif.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vtxt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vtxt.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixTXT.reg", My.Resources.txtfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixTXT.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixTXT.reg", My.Resources.txtfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixTXT.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vvbs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vvbs.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixVBS.reg", My.Resources.vbsfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixVBS.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixVBS.reg", My.Resources.vbsfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixVBS.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vwma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vwma.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixWMA.reg", My.Resources.wmafix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixWMA.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixWMA.reg", My.Resources.wmafix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixWMA.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vwmv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vwmv.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixWMV.reg", My.Resources.wmvfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixWMV.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixWMV.reg", My.Resources.wmvfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixWMV.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vvxml_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vvxml.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixXML.reg", My.Resources.xmlfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixXML.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixXML.reg", My.Resources.xmlfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixXML.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vzip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vzip.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixzip.reg", My.Resources.zipfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\vFixzip.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixzip.reg", My.Resources.zipfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\vFixzip.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
@@ -150,110 +150,110 @@ Partial Public Class Windows7
     ''' being the one shared name.
     ''' </summary>
     Private Sub PictureBox28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox28.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\fixBMP.reg", My.Resources.bmp_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\fixBMP.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\fixBMP.reg", My.Resources.bmp_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\fixBMP.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixCOM.reg", My.Resources.com_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixCOM.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixCOM.reg", My.Resources.com_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixCOM.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixDIR.reg", My.Resources.directory_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixDIR.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixDIR.reg", My.Resources.directory_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixDIR.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox21.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixDRI.reg", My.Resources.drive_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixDRI.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixDRI.reg", My.Resources.drive_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixDRI.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox24.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixGIF.reg", My.Resources.gif_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixGIF.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixGIF.reg", My.Resources.gif_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixGIF.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox20.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixFOL.reg", My.Resources.folder_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixFOL.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixFOL.reg", My.Resources.folder_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixFOL.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox19.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixICO.reg", My.Resources.ico_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixICO.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixICO.reg", My.Resources.ico_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixICO.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox18.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixIMG.reg", My.Resources.img_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixIMG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixIMG.reg", My.Resources.img_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixIMG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox17.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixINF.reg", My.Resources.inf_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixINF.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixINF.reg", My.Resources.inf_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixINF.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox16.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixJPEG.reg", My.Resources.jpeg_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixJPEG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixJPEG.reg", My.Resources.jpeg_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixJPEG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox25.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixJS.reg", My.Resources.js_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixJS.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixJS.reg", My.Resources.js_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixJS.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixREG.reg", My.Resources.reg_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixREG.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixREG.reg", My.Resources.reg_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixREG.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixSCR.reg", My.Resources.scr_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixSCR.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixSCR.reg", My.Resources.scr_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixSCR.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\Fixtif.reg", My.Resources.tiff_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\Fixtif.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\Fixtif.reg", My.Resources.tiff_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\Fixtif.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixVBS.reg", My.Resources.vbs_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixVBS.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixVBS.reg", My.Resources.vbs_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixVBS.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\Fixzip.reg", My.Resources.Zip, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\Fixzip.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\Fixzip.reg", My.Resources.Zip, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\Fixzip.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixTXT.reg", My.Resources.txt_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixTXT.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixTXT.reg", My.Resources.txt_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixTXT.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox12.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\FixMSC.reg", My.Resources.msc_fix_w7, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str + "\FixMSC.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\FixMSC.reg", My.Resources.msc_fix_w7, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder + "\FixMSC.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 

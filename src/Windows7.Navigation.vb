@@ -112,42 +112,42 @@ Partial Class Windows7
     Private Sub vavi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vavi.Click
         ' Append is False, so any earlier copy of the script is overwritten and the current
         ' bundled bytes are always what gets imported.
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixAVI.reg", My.Resources.avifix_vista, False)
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixAVI.reg", My.Resources.avifix_vista, False)
         ' The /s switch makes regedit merge the file without a confirmation prompt. The path is
         ' wrapped in quotes so a folder with spaces stays one argument.
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixAVI.reg""")
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixAVI.reg""")
         ' Process.Start returns as soon as regedit is launched, so this message appears before the
         ' import is known to have finished.
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vbmp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vbmp.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixBAT.reg", My.Resources.batfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixBAT.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixBAT.reg", My.Resources.batfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixBAT.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vvbmp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vvbmp.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixBMP.reg", My.Resources.bmpfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixBMP.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixBMP.reg", My.Resources.bmpfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixBMP.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vcom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vcom.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixCOM.reg", My.Resources.comfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixCOM.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixCOM.reg", My.Resources.comfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixCOM.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vdir.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixDIR.reg", My.Resources.dirfix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixDIR.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixDIR.reg", My.Resources.dirfix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixDIR.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 
     Private Sub vdri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vdri.Click
-        My.Computer.FileSystem.WriteAllBytes(str + "\vFixDRI.reg", My.Resources.drivefix_vista, False)
-        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & str & "\vFixDRI.reg""")
+        My.Computer.FileSystem.WriteAllBytes(tempFolder + "\vFixDRI.reg", My.Resources.drivefix_vista, False)
+        System.Diagnostics.Process.Start("RegEdit.exe", "/s """ & tempFolder & "\vFixDRI.reg""")
         MsgBox("File Fixed. You may restart your system, for changes to take effect.", MsgBoxStyle.Information, "Fix File Association")
     End Sub
 

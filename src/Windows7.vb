@@ -132,5 +132,5 @@ Partial Public Class Windows7
     ''' before InitializeComponent. It reads the process environment once, and the result does not
     ''' follow later changes to the environment.
     ''' </summary>
-    Dim str As String = Environ("TEMP")
+    Dim tempFolder As String = Environ("TEMP")
 End Class
