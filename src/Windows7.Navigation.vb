@@ -25,7 +25,7 @@ Partial Class Windows7
         Welcome.Font = New Font(Welcome.Font, FontStyle.Regular)
     End Sub
 
-    Private Sub WIndows7p2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Windows7p2.LinkClicked
+    Private Sub Windows7p2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Windows7p2.LinkClicked
         Panel1.BringToFront()
 
         Vistap1.Font = New Font(Vistap1.Font, FontStyle.Regular)
@@ -71,7 +71,7 @@ Partial Class Windows7
         Welcome.Font = New Font(Welcome.Font, FontStyle.Regular)
     End Sub
 
-    Private Sub vistap1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Vistap1.LinkClicked
+    Private Sub Vistap1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Vistap1.LinkClicked
         Panel3.BringToFront()
         Windows7p1.Font = New Font(Windows7p1.Font, FontStyle.Regular)
 
@@ -86,7 +86,7 @@ Partial Class Windows7
         Welcome.Font = New Font(Welcome.Font, FontStyle.Regular)
     End Sub
 
-    Private Sub vistap2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Vistap2.LinkClicked
+    Private Sub Vistap2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Vistap2.LinkClicked
         Panel4.BringToFront()
         Windows7p1.Font = New Font(Windows7p1.Font, FontStyle.Regular)
 
