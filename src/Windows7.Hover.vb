@@ -1,8 +1,6 @@
 Partial Public Class Windows7
     Inherits System.Windows.Forms.Form
 
-    Private a As String
-
     ''' <summary>
     ''' Shell tries to start the text as a program in a minimized, focused window. A URL is not an
     ''' executable, so when Shell throws, Process.Start opens the same address with the handler the
