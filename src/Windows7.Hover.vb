@@ -53,11 +53,10 @@ Partial Public Class Windows7
 
     Private Sub Windows7_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ' GetPathRoot reduces the system directory to its drive root, for example
-            ' "C:\Windows\system32" to "C:\". GetFiles without a SearchOption looks only in that
-            ' root folder, not in subfolders. With a three-letter extension in the pattern, .NET
+            ' The fixes are written to the temp folder. GetFiles without a SearchOption looks only
+            ' in that folder, not in subfolders. With a three-letter extension in the pattern, .NET
             ' also matches longer extensions that begin with it, such as ".regx".
-            Dim regs() As String = System.IO.Directory.GetFiles(System.IO.Path.GetPathRoot(Environment.SystemDirectory), "*.reg")
+            Dim regs() As String = System.IO.Directory.GetFiles(tempFolder, "*.reg")
             ' The first file that cannot be deleted throws and ends the loop, so later files in
             ' the array stay in place. The message box reports that one error after the form has
             ' already closed.

@@ -13,6 +13,11 @@ Public Class FixTests
 
     ''' <summary>Clicks the icon and closes the "File Fixed" box from a timer that runs inside its loop.</summary>
     Private Shared Function ClickAndCloseTheBox(ByVal form As Windows7, ByVal icon As Control) As String
+        Return CloseTheBoxDuring(form, Sub() Raise(icon, "OnClick", EventArgs.Empty))
+    End Function
+
+    ''' <summary>Does the action and closes any box it shows from a timer that runs inside the box's loop.</summary>
+    Private Shared Function CloseTheBoxDuring(ByVal form As Windows7, ByVal action As Action) As String
         Dim caption As String = Nothing
         Using closer As New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
@@ -22,7 +27,7 @@ Public Class FixTests
                                         Next
                                     End Sub
             closer.Start()
-            Raise(icon, "OnClick", EventArgs.Empty)
+            action()
         End Using
         Return caption
     End Function
@@ -69,5 +74,15 @@ Public Class FixTests
             ClickAndCloseTheBox(form, form.vgif)
         End Using
         Assert.Equal(Fix_File_Association.My.Resources.giffix_vista, IO.File.ReadAllBytes(IO.Path.Combine(Temp, "vFixGIF.reg")))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowDeletesTheFixesItWrote()
+        Dim form As New Windows7()
+        form.Show()
+        ClickAndCloseTheBox(form, form.vzip)
+        Assert.True(IO.File.Exists(IO.Path.Combine(Temp, "vFixzip.reg")))
+        Assert.Null(CloseTheBoxDuring(form, AddressOf form.Close))
+        Assert.False(IO.File.Exists(IO.Path.Combine(Temp, "vFixzip.reg")))
     End Sub
 End Class
